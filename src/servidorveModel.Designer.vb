@@ -1,0 +1,555 @@
+Option Strict Off
+Option Explicit On
+
+Imports System
+Imports System.Data.Objects
+Imports System.Data.Objects.DataClasses
+Imports System.Linq
+Imports System.Runtime.Serialization
+Imports System.Xml.Serialization
+
+<Assembly: EdmSchemaAttribute()>
+
+#Region "Contextos"
+
+Public Class Utilidades
+    Private Shared conexion As tsl5.Datos.BBDD
+
+    Public Shared Function NuevaConexion(Optional ByVal bd As tsl5.Datos.BBDD = Nothing, Optional ByVal ip As String = "localhost") As servidorveEntities
+        If bd Is Nothing Then
+            If (conexion Is Nothing) Then
+                conexion = ObtieneCBD(False, ip)
+            End If
+        Else
+            conexion = bd
+        End If
+        Try
+            Dim con As servidorveEntities = Conectar(conexion.Servidor, conexion.DataBase, conexion.Puerto, conexion.Usuario, conexion.Password)
+            Return con
+        Catch ex As Exception
+            Throw New Exception(ex.Message, ex)
+        End Try
+    End Function
+
+    Public Shared Function Conectar(ByVal Servidor As String, Database As String, Puerto As Integer, Usuario As String, Passwordenc As String, Optional MiliSegundosReintentos As Integer = 30000) As servidorveEntities
+        Dim Timer As System.Diagnostics.Stopwatch = New Stopwatch
+        Try
+            Timer.Start()
+            While True
+                Try
+                    Dim db As servidorveEntities = New servidorveEntities(tsl5.bbdd.ObtieneEntityConnectionStringMysql(Servidor, Database, Puerto, Usuario, Passwordenc, "servidor", False, False))
+                    Dim cuantos As Integer = db.constantesc.Count
+                    Return db
+                Catch ex As Exception
+                    If (Timer.ElapsedMilliseconds > MiliSegundosReintentos) Then
+                        Throw New Exception("Error conectando a " + Servidor + " puerto " + Puerto.ToString + " usuario " + Usuario + " " + ex.Message, ex)
+                    End If
+                    System.Threading.Thread.Sleep(100)
+                End Try
+            End While
+        Finally
+            Try
+                Timer.Stop()
+            Catch ex As Exception
+            End Try
+        End Try
+    End Function
+
+
+    Public Shared Function ObtieneCBD(Optional desarrollo As Boolean = False, Optional ByVal ip As String = "localhost") As tsl5.Datos.BBDD
+        'Obtiene una BD para el depósito
+        Dim BD As New tsl5.Datos.BBDD
+        Dim args() As String = Environment.GetCommandLineArgs
+
+        If Not (desarrollo = False AndAlso (args.Length <= 1 OrElse args(1) <> "desarrollo")) OrElse System.IO.Directory.Exists("c:\jalberen.tfs") Then
+            BD.DataBase = "servidorve"
+            BD.Password = "<password>"
+            BD.Usuario = "VE"
+            BD.Tipo = tsl5.Enumeraciones.TipoBD.Mysql
+            BD.Servidor = "192.168.100.101"
+            BD.Puerto = 13306
+            Return BD
+
+        Else
+            BD.DataBase = "servidorve"
+            BD.Password = "<password>"
+            BD.Usuario = "VE"
+            BD.Tipo = tsl5.Enumeraciones.TipoBD.Mysql
+            BD.Servidor = ip
+            BD.Puerto = 13306
+            Return BD
+        End If
+    End Function
+End Class
+
+#End Region
+
+#Region "Entidades"
+
+#Region "Entidades Traducidas"
+#Region "Entidad Maestra organismosasociados_obsoleto "
+
+<EdmEntityTypeAttribute(NamespaceName:="servidorveModel", Name:="organismosasociados_obsoleto"), Serializable(), DataContractAttribute(IsReference:=True)>
+Public Class organismosasociados_obsoleto
+    Inherits EntityObject
+    ''' <summary>
+    ''' Crear un nuevo objeto organismosasociados_obsoleto.
+    ''' </summary>
+    ''' <param name="id">Valor inicial de la propiedad id.</param>
+    ''' <param name="nombre">Valor inicial de la propiedad Nombre.</param>
+    Public Shared Function Createorganismosasociados_obsoleto(ByVal id As Integer, ByVal nombre As String) As organismosasociados_obsoleto
+        Dim organismosasociados_obsoleto As New organismosasociados_obsoleto()
+        organismosasociados_obsoleto.id = id
+        organismosasociados_obsoleto.Nombre = nombre
+        Return organismosasociados_obsoleto
+    End Function
+
+    ''' <summary>
+    ''' No hay documentación disponible.
+    ''' </summary>
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=True, IsNullable:=False), DataMemberAttribute()>
+    Public Property id() As Integer
+        Get
+            Return _id
+        End Get
+        Set(ByVal value As Integer)
+            If (_id <> value) Then
+                ReportPropertyChanging("id")
+                _id = StructuralObject.SetValidValue(value, "id")
+                ReportPropertyChanged("id")
+            End If
+        End Set
+    End Property
+    Private _id As Integer
+
+    ''' <summary>
+    ''' No hay documentación disponible.
+    ''' </summary>
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=False), DataMemberAttribute()>
+    Public Property Nombre() As String
+        Get
+            Return _Nombre
+        End Get
+        Set(ByVal value As String)
+            ReportPropertyChanging("Nombre")
+            _Nombre = StructuralObject.SetValidValue(value, False, "Nombre")
+            ReportPropertyChanged("Nombre")
+        End Set
+    End Property
+    Private _Nombre As String
+
+    ''' <summary>
+    ''' No hay documentación disponible.
+    ''' </summary>
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True), DataMemberAttribute()>
+    Public Property Clave() As String
+        Get
+            Return _Clave
+        End Get
+        Set(ByVal value As String)
+            ReportPropertyChanging("Clave")
+            _Clave = StructuralObject.SetValidValue(value, True, "Clave")
+            ReportPropertyChanged("Clave")
+        End Set
+    End Property
+    Private _Clave As String
+
+End Class
+
+#End Region
+#Region "Entidad Maestra revocaciones "
+
+<EdmEntityTypeAttribute(NamespaceName:="servidorveModel", Name:="revocaciones"), Serializable(), DataContractAttribute(IsReference:=True)>
+Public Class revocaciones
+    Inherits EntityObject
+    ''' <summary>
+    ''' Crear un nuevo objeto revocaciones.
+    ''' </summary>
+    ''' <param name="numero_Revocacion">Valor inicial de la propiedad Numero_Revocacion.</param>
+    Public Shared Function Createrevocaciones(ByVal numero_Revocacion As String) As revocaciones
+        Dim revocaciones As New revocaciones()
+        revocaciones.Numero_Revocacion = numero_Revocacion
+        Return revocaciones
+    End Function
+
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=True, IsNullable:=False), DataMemberAttribute()>
+    Public Property Numero_Revocacion() As String
+        Get
+            Return _Numero_Revocacion
+        End Get
+        Set(ByVal value As String)
+            If (_Numero_Revocacion <> value) Then
+                ReportPropertyChanging("Numero_Revocacion")
+                _Numero_Revocacion = StructuralObject.SetValidValue(value, False, "Numero_Revocacion")
+                ReportPropertyChanged("Numero_Revocacion")
+            End If
+        End Set
+    End Property
+    Private _Numero_Revocacion As String
+
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True), DataMemberAttribute()>
+    Public Property CERT_ID() As String
+        Get
+            Return _CERT_ID
+        End Get
+        Set(ByVal value As String)
+            ReportPropertyChanging("CERT_ID")
+            _CERT_ID = StructuralObject.SetValidValue(value, True, "CERT_ID")
+            ReportPropertyChanged("CERT_ID")
+        End Set
+    End Property
+    Private _CERT_ID As String
+
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True), DataMemberAttribute()>
+    Public Property Fecha_Peticion_Revocacion() As Nullable(Of Date)
+        Get
+            Return _Fecha_Peticion_Revocacion
+        End Get
+        Set(ByVal value As Nullable(Of Date))
+            ReportPropertyChanging("Fecha_Peticion_Revocacion")
+            _Fecha_Peticion_Revocacion = StructuralObject.SetValidValue(value, "Fecha_Peticion_Revocacion")
+            ReportPropertyChanged("Fecha_Peticion_Revocacion")
+        End Set
+    End Property
+    Private _Fecha_Peticion_Revocacion As Nullable(Of Date)
+
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True), DataMemberAttribute()>
+    Public Property Fecha_Publicacion_CRL() As Nullable(Of Date)
+        Get
+            Return _Fecha_Publicacion_CRL
+        End Get
+        Set(ByVal value As Nullable(Of Date))
+            ReportPropertyChanging("Fecha_Publicacion_CRL")
+            _Fecha_Publicacion_CRL = StructuralObject.SetValidValue(value, "Fecha_Publicacion_CRL")
+            ReportPropertyChanged("Fecha_Publicacion_CRL")
+        End Set
+    End Property
+    Private _Fecha_Publicacion_CRL As Nullable(Of Date)
+
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True), DataMemberAttribute()>
+    Public Property Tipo() As String
+        Get
+            Return _Tipo
+        End Get
+        Set(ByVal value As String)
+            ReportPropertyChanging("Tipo")
+            _Tipo = StructuralObject.SetValidValue(value, True, "Tipo")
+            ReportPropertyChanged("Tipo")
+        End Set
+    End Property
+    Private _Tipo As String
+
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True), DataMemberAttribute()>
+    Public Property Causa() As String
+        Get
+            Return _Causa
+        End Get
+        Set(ByVal value As String)
+            ReportPropertyChanging("Causa")
+            _Causa = StructuralObject.SetValidValue(value, True, "Causa")
+            ReportPropertyChanged("Causa")
+        End Set
+    End Property
+    Private _Causa As String
+
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True), DataMemberAttribute()>
+    Public Property Observaciones() As String
+        Get
+            Return _Observaciones
+        End Get
+        Set(ByVal value As String)
+            ReportPropertyChanging("Observaciones")
+            _Observaciones = StructuralObject.SetValidValue(value, True, "Observaciones")
+            ReportPropertyChanged("Observaciones")
+        End Set
+    End Property
+    Private _Observaciones As String
+
+End Class
+
+#End Region
+#Region "Entidad Maestra sucesos_obsoleto "
+
+<EdmEntityTypeAttribute(NamespaceName:="servidorveModel", Name:="sucesos_obsoleto"), Serializable(), DataContractAttribute(IsReference:=True)>
+Public Class sucesos_obsoleto
+    Inherits EntityObject
+    ''' <summary>
+    ''' Crear un nuevo objeto sucesos_obsoleto.
+    ''' </summary>
+    ''' <param name="NLI">Valor inicial de la propiedad NLI.</param>
+    Public Shared Function Createsucesos_obsoleto(ByVal nLI As Integer) As sucesos_obsoleto
+        Dim sucesos_obsoleto As New sucesos_obsoleto()
+        sucesos_obsoleto.NLI = nLI
+        Return sucesos_obsoleto
+    End Function
+
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=True, IsNullable:=False), DataMemberAttribute()>
+    Public Property NLI() As Integer
+        Get
+            Return _NLI
+        End Get
+        Set(ByVal value As Integer)
+            If (_NLI <> value) Then
+                ReportPropertyChanging("NLI")
+                _NLI = StructuralObject.SetValidValue(value, "NLI")
+                ReportPropertyChanged("NLI")
+            End If
+        End Set
+    End Property
+    Private _NLI As Integer
+
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True), DataMemberAttribute()>
+    Public Property Fecha() As Nullable(Of Date)
+        Get
+            Return _Fecha
+        End Get
+        Set(ByVal value As Nullable(Of Date))
+            ReportPropertyChanging("Fecha")
+            _Fecha = StructuralObject.SetValidValue(value, "Fecha")
+            ReportPropertyChanged("Fecha")
+        End Set
+    End Property
+    Private _Fecha As Nullable(Of Date)
+
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True), DataMemberAttribute()>
+    Public Property Tipo() As String
+        Get
+            Return _Tipo
+        End Get
+        Set(ByVal value As String)
+            ReportPropertyChanging("Tipo")
+            _Tipo = StructuralObject.SetValidValue(value, True, "Tipo")
+            ReportPropertyChanged("Tipo")
+        End Set
+    End Property
+    Private _Tipo As String
+
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True), DataMemberAttribute()>
+    Public Property Mensaje() As String
+        Get
+            Return _Mensaje
+        End Get
+        Set(ByVal value As String)
+            ReportPropertyChanging("Mensaje")
+            _Mensaje = StructuralObject.SetValidValue(value, True, "Mensaje")
+            ReportPropertyChanged("Mensaje")
+        End Set
+    End Property
+    Private _Mensaje As String
+
+End Class
+
+#End Region
+#Region "Entidad Maestra trabajosreservados_obsoleto "
+
+<EdmEntityTypeAttribute(NamespaceName:="servidorveModel", Name:="trabajosreservados_obsoleto"), Serializable(), DataContractAttribute(IsReference:=True)>
+Public Class trabajosreservados_obsoleto
+    Inherits EntityObject
+    ''' <summary>
+    ''' Crear un nuevo objeto trabajosreservados_obsoleto.
+    ''' </summary>
+    ''' <param name="NLI">Valor inicial de la propiedad NLI.</param>
+    ''' <param name="trabajo">Valor inicial de la propiedad Trabajo.</param>
+    Public Shared Function Createtrabajosreservados_obsoleto(ByVal nLI As Integer, ByVal trabajo As Integer) As trabajosreservados_obsoleto
+        Dim trabajosreservados_obsoleto As New trabajosreservados_obsoleto()
+        trabajosreservados_obsoleto.NLI = nLI
+        trabajosreservados_obsoleto.Trabajo = trabajo
+        Return trabajosreservados_obsoleto
+    End Function
+
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=True, IsNullable:=False), DataMemberAttribute()>
+    Public Property NLI() As Integer
+        Get
+            Return _NLI
+        End Get
+        Set(ByVal value As Integer)
+            If (_NLI <> value) Then
+                ReportPropertyChanging("NLI")
+                _NLI = StructuralObject.SetValidValue(value, "NLI")
+                ReportPropertyChanged("NLI")
+            End If
+        End Set
+    End Property
+    Private _NLI As Integer
+
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True), DataMemberAttribute()>
+    Public Property Numero_Reserva() As String
+        Get
+            Return _Numero_Reserva
+        End Get
+        Set(ByVal value As String)
+            ReportPropertyChanging("Numero_Reserva")
+            _Numero_Reserva = StructuralObject.SetValidValue(value, True, "Numero_Reserva")
+            ReportPropertyChanged("Numero_Reserva")
+        End Set
+    End Property
+    Private _Numero_Reserva As String
+
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True), DataMemberAttribute()>
+    Public Property Numero_Instalacion() As String
+        Get
+            Return _Numero_Instalacion
+        End Get
+        Set(ByVal value As String)
+            ReportPropertyChanging("Numero_Instalacion")
+            _Numero_Instalacion = StructuralObject.SetValidValue(value, True, "Numero_Instalacion")
+            ReportPropertyChanged("Numero_Instalacion")
+        End Set
+    End Property
+    Private _Numero_Instalacion As String
+
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True), DataMemberAttribute()>
+    Public Property Numero_Instalacion_Solicitadora() As String
+        Get
+            Return _Numero_Instalacion_Solicitadora
+        End Get
+        Set(ByVal value As String)
+            ReportPropertyChanging("Numero_Instalacion_Solicitadora")
+            _Numero_Instalacion_Solicitadora = StructuralObject.SetValidValue(value, True, "Numero_Instalacion_Solicitadora")
+            ReportPropertyChanged("Numero_Instalacion_Solicitadora")
+        End Set
+    End Property
+    Private _Numero_Instalacion_Solicitadora As String
+
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True), DataMemberAttribute()>
+    Public Property Numero_Trabajo() As String
+        Get
+            Return _Numero_Trabajo
+        End Get
+        Set(ByVal value As String)
+            ReportPropertyChanging("Numero_Trabajo")
+            _Numero_Trabajo = StructuralObject.SetValidValue(value, True, "Numero_Trabajo")
+            ReportPropertyChanged("Numero_Trabajo")
+        End Set
+    End Property
+    Private _Numero_Trabajo As String
+
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=False), DataMemberAttribute()>
+    Public Property Trabajo() As Integer
+        Get
+            Return _Trabajo
+        End Get
+        Set(ByVal value As Integer)
+            ReportPropertyChanging("Trabajo")
+            _Trabajo = StructuralObject.SetValidValue(value, "Trabajo")
+            ReportPropertyChanged("Trabajo")
+        End Set
+    End Property
+    Private _Trabajo As Integer
+
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True), DataMemberAttribute()>
+    Public Property Fecha_Reserva() As Nullable(Of Date)
+        Get
+            Return _Fecha_Reserva
+        End Get
+        Set(ByVal value As Nullable(Of Date))
+            ReportPropertyChanging("Fecha_Reserva")
+            _Fecha_Reserva = StructuralObject.SetValidValue(value, "Fecha_Reserva")
+            ReportPropertyChanged("Fecha_Reserva")
+        End Set
+    End Property
+    Private _Fecha_Reserva As Nullable(Of Date)
+
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True), DataMemberAttribute()>
+    Public Property Tipo_Actuacion() As String
+        Get
+            Return _Tipo_Actuacion
+        End Get
+        Set(ByVal value As String)
+            ReportPropertyChanging("Tipo_Actuacion")
+            _Tipo_Actuacion = StructuralObject.SetValidValue(value, True, "Tipo_Actuacion")
+            ReportPropertyChanged("Tipo_Actuacion")
+        End Set
+    End Property
+    Private _Tipo_Actuacion As String
+
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True), DataMemberAttribute()>
+    Public Property Grupo_Trabajo() As String
+        Get
+            Return _Grupo_Trabajo
+        End Get
+        Set(ByVal value As String)
+            ReportPropertyChanging("Grupo_Trabajo")
+            _Grupo_Trabajo = StructuralObject.SetValidValue(value, True, "Grupo_Trabajo")
+            ReportPropertyChanged("Grupo_Trabajo")
+        End Set
+    End Property
+    Private _Grupo_Trabajo As String
+
+End Class
+
+#End Region
+#Region "Entidad Maestra usuarios "
+
+<EdmEntityTypeAttribute(NamespaceName:="servidorveModel", Name:="usuarios"), Serializable(), DataContractAttribute(IsReference:=True)>
+Public Class usuarios
+    Inherits EntityObject
+    ''' <summary>
+    ''' Crear un nuevo objeto usuarios.
+    ''' </summary>
+    ''' <param name="codigo">Valor inicial de la propiedad Codigo.</param>
+    Public Shared Function Createusuarios(ByVal codigo As String) As usuarios
+        Dim usuarios As New usuarios()
+        usuarios.Codigo = codigo
+        Return usuarios
+    End Function
+
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=True, IsNullable:=False), DataMemberAttribute()>
+    Public Property Codigo() As String
+        Get
+            Return _Codigo
+        End Get
+        Set(ByVal value As String)
+            If (_Codigo <> value) Then
+                ReportPropertyChanging("Codigo")
+                _Codigo = StructuralObject.SetValidValue(value, False, "Codigo")
+                ReportPropertyChanged("Codigo")
+            End If
+        End Set
+    End Property
+    Private _Codigo As String
+
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True), DataMemberAttribute()>
+    Public Property Nombre() As String
+        Get
+            Return _Nombre
+        End Get
+        Set(ByVal value As String)
+            ReportPropertyChanging("Nombre")
+            _Nombre = StructuralObject.SetValidValue(value, True, "Nombre")
+            ReportPropertyChanged("Nombre")
+        End Set
+    End Property
+    Private _Nombre As String
+
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True), DataMemberAttribute()>
+    Public Property Grupo() As String
+        Get
+            Return _Grupo
+        End Get
+        Set(ByVal value As String)
+            ReportPropertyChanging("Grupo")
+            _Grupo = StructuralObject.SetValidValue(value, True, "Grupo")
+            ReportPropertyChanged("Grupo")
+        End Set
+    End Property
+    Private _Grupo As String
+
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True), DataMemberAttribute()>
+    Public Property Clave_Acceso() As String
+        Get
+            Return _Clave_Acceso
+        End Get
+        Set(ByVal value As String)
+            ReportPropertyChanging("Clave_Acceso")
+            _Clave_Acceso = StructuralObject.SetValidValue(value, True, "Clave_Acceso")
+            ReportPropertyChanged("Clave_Acceso")
+        End Set
+    End Property
+    Private _Clave_Acceso As String
+
+End Class
+
+#End Region
+#End Region
+#End Region
