@@ -3,10 +3,10 @@ Option Explicit On
 
 
 <Global.System.Serializable()>  _
-<Global.System.Data.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="servidorveModel", Name:="cambioestados_obsoleto")>  _
+<Global.System.Data.Entity.Core.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="servidorveModel", Name:="cambioestados_obsoleto")>  _
 <Global.System.Runtime.Serialization.DataContractAttribute(IsReference:=true)>  _
 Partial Public Class cambioestados_obsoleto
-    Inherits Global.System.Data.Objects.DataClasses.EntityObject
+    Inherits Global.System.Data.Entity.Core.Objects.DataClasses.EntityObject
 	#Region "Factory Method"
 	
 	    '''<summary>
@@ -34,7 +34,7 @@ Partial Public Class cambioestados_obsoleto
 	    ''' tracker refuses a key change on an attached entity. Assigning the same key again does
 	    ''' nothing.
 	    ''' </summary>
-	    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false)>  _
+	    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false)>  _
 	    <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
 	    Public Property id() As Integer
 	        Get
@@ -46,14 +46,14 @@ Partial Public Class cambioestados_obsoleto
 	                ' ReportPropertyChanged after it. The tracker expects the two calls in that
 	                ' order for the same member name.
 	                Me.ReportPropertyChanging("id")
-	                Me._id = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "id")
+	                Me._id = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "id")
 	                Me.ReportPropertyChanged("id")
 	            End If
 	        End Set
 	    End Property
 	    Private _id As Integer
 	
-	    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
+	    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
 	    <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
 	    Public Property Numero_Documento() As String
 	        Get
@@ -66,13 +66,13 @@ Partial Public Class cambioestados_obsoleto
 	            Me.ReportPropertyChanging("Numero_Documento")
 	            ' True lets the column hold Nothing. Passing false would make a null assignment
 	            ' throw.
-	            Me._Numero_Documento = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "Numero_Documento")
+	            Me._Numero_Documento = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "Numero_Documento")
 	            Me.ReportPropertyChanged("Numero_Documento")
 	        End Set
 	    End Property
 	    Private _Numero_Documento As String
 	
-	    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
+	    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
 	    <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
 	    Public Property Numero_Instalacion() As String
 	        Get
@@ -80,13 +80,13 @@ Partial Public Class cambioestados_obsoleto
 	        End Get
 	        Set
 	            Me.ReportPropertyChanging("Numero_Instalacion")
-	            Me._Numero_Instalacion = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "Numero_Instalacion")
+	            Me._Numero_Instalacion = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "Numero_Instalacion")
 	            Me.ReportPropertyChanged("Numero_Instalacion")
 	        End Set
 	    End Property
 	    Private _Numero_Instalacion As String
 	
-	    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
+	    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
 	    <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
 	    Public Property Fecha_Peticion() As Global.System.Nullable(Of Date)
 	        Get
@@ -95,13 +95,13 @@ Partial Public Class cambioestados_obsoleto
 	        Set
 	            ' Nothing here stores NULL, and no default date is filled in.
 	            Me.ReportPropertyChanging("Fecha_Peticion")
-	            Me._Fecha_Peticion = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "Fecha_Peticion")
+	            Me._Fecha_Peticion = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "Fecha_Peticion")
 	            Me.ReportPropertyChanged("Fecha_Peticion")
 	        End Set
 	    End Property
 	    Private _Fecha_Peticion As Global.System.Nullable(Of Date)
 	
-	    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
+	    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
 	    <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
 	    Public Property Fecha_Comunicacion() As Global.System.Nullable(Of Date)
 	        Get
@@ -109,13 +109,13 @@ Partial Public Class cambioestados_obsoleto
 	        End Get
 	        Set
 	            Me.ReportPropertyChanging("Fecha_Comunicacion")
-	            Me._Fecha_Comunicacion = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "Fecha_Comunicacion")
+	            Me._Fecha_Comunicacion = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "Fecha_Comunicacion")
 	            Me.ReportPropertyChanged("Fecha_Comunicacion")
 	        End Set
 	    End Property
 	    Private _Fecha_Comunicacion As Global.System.Nullable(Of Date)
 	
-	    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false)>  _
+	    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false)>  _
 	    <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
 	    Public Property Comunicado() As Boolean
 	        Get
@@ -125,13 +125,13 @@ Partial Public Class cambioestados_obsoleto
 	            ' A Boolean cannot be Nothing. An object built without the factory holds False
 	            ' until set.
 	            Me.ReportPropertyChanging("Comunicado")
-	            Me._Comunicado = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "Comunicado")
+	            Me._Comunicado = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "Comunicado")
 	            Me.ReportPropertyChanged("Comunicado")
 	        End Set
 	    End Property
 	    Private _Comunicado As Boolean
 	
-	    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
+	    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
 	    <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
 	    Public Property Estado() As String
 	        Get
@@ -139,13 +139,13 @@ Partial Public Class cambioestados_obsoleto
 	        End Get
 	        Set
 	            Me.ReportPropertyChanging("Estado")
-	            Me._Estado = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "Estado")
+	            Me._Estado = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "Estado")
 	            Me.ReportPropertyChanged("Estado")
 	        End Set
 	    End Property
 	    Private _Estado As String
 	
-	    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
+	    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
 	    <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
 	    Public Property Observaciones() As String
 	        Get
@@ -153,7 +153,7 @@ Partial Public Class cambioestados_obsoleto
 	        End Get
 	        Set
 	            Me.ReportPropertyChanging("Observaciones")
-	            Me._Observaciones = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "Observaciones")
+	            Me._Observaciones = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "Observaciones")
 	            Me.ReportPropertyChanged("Observaciones")
 	        End Set
 	    End Property

@@ -3,10 +3,10 @@ Option Explicit On
 
 
 <Global.System.Serializable()>  _
-<Global.System.Data.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="servidorveModel", Name:="certificados")>  _
+<Global.System.Data.Entity.Core.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="servidorveModel", Name:="certificados")>  _
 <Global.System.Runtime.Serialization.DataContractAttribute(IsReference:=true)>  _
 Partial Public Class certificados
-    Inherits Global.System.Data.Objects.DataClasses.EntityObject
+    Inherits Global.System.Data.Entity.Core.Objects.DataClasses.EntityObject
 	#Region "Factory Method"
 	
 	    '''<summary>
@@ -28,7 +28,7 @@ Partial Public Class certificados
 	    ''' NLI is the entity key, not CERT_ID. CERT_ID may be Nothing, and nothing in this class
 	    ''' makes it unique.
 	    ''' </summary>
-	    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false)>  _
+	    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false)>  _
 	    <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
 	    Public Property NLI() As Integer
 	        Get
@@ -39,14 +39,14 @@ Partial Public Class certificados
 	            ' certificate without the tracker refusing a key change.
 	            If (Me._NLI <> value) Then
 	                Me.ReportPropertyChanging("NLI")
-	                Me._NLI = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "NLI")
+	                Me._NLI = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "NLI")
 	                Me.ReportPropertyChanged("NLI")
 	            End If
 	        End Set
 	    End Property
 	    Private _NLI As Integer
 	
-	    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
+	    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
 	    <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
 	    Public Property Codigo() As String
 	        Get
@@ -57,13 +57,13 @@ Partial Public Class certificados
 	            ' passed to ReportPropertyChanging and ReportPropertyChanged must stay identical
 	            ' to the property name, or the tracker cannot match the member.
 	            Me.ReportPropertyChanging("Codigo")
-	            Me._Codigo = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "Codigo")
+	            Me._Codigo = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "Codigo")
 	            Me.ReportPropertyChanged("Codigo")
 	        End Set
 	    End Property
 	    Private _Codigo As String
 	
-	    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
+	    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
 	    <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
 	    Public Property DNI() As String
 	        Get
@@ -71,13 +71,13 @@ Partial Public Class certificados
 	        End Get
 	        Set
 	            Me.ReportPropertyChanging("DNI")
-	            Me._DNI = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "DNI")
+	            Me._DNI = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "DNI")
 	            Me.ReportPropertyChanged("DNI")
 	        End Set
 	    End Property
 	    Private _DNI As String
 	
-	    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
+	    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
 	    <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
 	    Public Property Numero_Personal() As String
 	        Get
@@ -85,13 +85,13 @@ Partial Public Class certificados
 	        End Get
 	        Set
 	            Me.ReportPropertyChanging("Numero_Personal")
-	            Me._Numero_Personal = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "Numero_Personal")
+	            Me._Numero_Personal = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "Numero_Personal")
 	            Me.ReportPropertyChanged("Numero_Personal")
 	        End Set
 	    End Property
 	    Private _Numero_Personal As String
 	
-	    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
+	    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
 	    <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
 	    Public Property Nombre() As String
 	        Get
@@ -99,13 +99,13 @@ Partial Public Class certificados
 	        End Get
 	        Set
 	            Me.ReportPropertyChanging("Nombre")
-	            Me._Nombre = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "Nombre")
+	            Me._Nombre = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "Nombre")
 	            Me.ReportPropertyChanged("Nombre")
 	        End Set
 	    End Property
 	    Private _Nombre As String
 	
-	    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
+	    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
 	    <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
 	    Public Property Apellidos() As String
 	        Get
@@ -113,13 +113,13 @@ Partial Public Class certificados
 	        End Get
 	        Set
 	            Me.ReportPropertyChanging("Apellidos")
-	            Me._Apellidos = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "Apellidos")
+	            Me._Apellidos = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "Apellidos")
 	            Me.ReportPropertyChanged("Apellidos")
 	        End Set
 	    End Property
 	    Private _Apellidos As String
 	
-	    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
+	    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
 	    <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
 	    Public Property Login_Expendedor() As String
 	        Get
@@ -129,13 +129,13 @@ Partial Public Class certificados
 	            ' This is stored as given. No format check is applied to the login or address
 	            ' values here.
 	            Me.ReportPropertyChanging("Login_Expendedor")
-	            Me._Login_Expendedor = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "Login_Expendedor")
+	            Me._Login_Expendedor = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "Login_Expendedor")
 	            Me.ReportPropertyChanged("Login_Expendedor")
 	        End Set
 	    End Property
 	    Private _Login_Expendedor As String
 	
-	    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
+	    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
 	    <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
 	    Public Property Ip_Expendedor() As String
 	        Get
@@ -143,13 +143,13 @@ Partial Public Class certificados
 	        End Get
 	        Set
 	            Me.ReportPropertyChanging("Ip_Expendedor")
-	            Me._Ip_Expendedor = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "Ip_Expendedor")
+	            Me._Ip_Expendedor = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "Ip_Expendedor")
 	            Me.ReportPropertyChanged("Ip_Expendedor")
 	        End Set
 	    End Property
 	    Private _Ip_Expendedor As String
 	
-	    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
+	    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
 	    <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
 	    Public Property Tipo() As String
 	        Get
@@ -157,13 +157,13 @@ Partial Public Class certificados
 	        End Get
 	        Set
 	            Me.ReportPropertyChanging("Tipo")
-	            Me._Tipo = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "Tipo")
+	            Me._Tipo = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "Tipo")
 	            Me.ReportPropertyChanged("Tipo")
 	        End Set
 	    End Property
 	    Private _Tipo As String
 	
-	    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
+	    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
 	    <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
 	    Public Property Titulo() As String
 	        Get
@@ -171,13 +171,13 @@ Partial Public Class certificados
 	        End Get
 	        Set
 	            Me.ReportPropertyChanging("Titulo")
-	            Me._Titulo = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "Titulo")
+	            Me._Titulo = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "Titulo")
 	            Me.ReportPropertyChanged("Titulo")
 	        End Set
 	    End Property
 	    Private _Titulo As String
 	
-	    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
+	    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
 	    <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
 	    Public Property Tipo_Contenido() As String
 	        Get
@@ -185,13 +185,13 @@ Partial Public Class certificados
 	        End Get
 	        Set
 	            Me.ReportPropertyChanging("Tipo_Contenido")
-	            Me._Tipo_Contenido = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "Tipo_Contenido")
+	            Me._Tipo_Contenido = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "Tipo_Contenido")
 	            Me.ReportPropertyChanged("Tipo_Contenido")
 	        End Set
 	    End Property
 	    Private _Tipo_Contenido As String
 	
-	    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
+	    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
 	    <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
 	    Public Property CERT_ID() As String
 	        Get
@@ -201,13 +201,13 @@ Partial Public Class certificados
 	            ' CERT_ID is an ordinary nullable column. Setting it to Nothing, or to a value
 	            ' another row already holds, passes this setter.
 	            Me.ReportPropertyChanging("CERT_ID")
-	            Me._CERT_ID = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "CERT_ID")
+	            Me._CERT_ID = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "CERT_ID")
 	            Me.ReportPropertyChanged("CERT_ID")
 	        End Set
 	    End Property
 	    Private _CERT_ID As String
 	
-	    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
+	    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
 	    <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
 	    Public Property CERT_ID_Relacionado() As String
 	        Get
@@ -217,13 +217,13 @@ Partial Public Class certificados
 	            ' This is a plain string reference to another certificate's CERT_ID. No navigation
 	            ' property or key check verifies that such a row exists.
 	            Me.ReportPropertyChanging("CERT_ID_Relacionado")
-	            Me._CERT_ID_Relacionado = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "CERT_ID_Relacionado")
+	            Me._CERT_ID_Relacionado = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "CERT_ID_Relacionado")
 	            Me.ReportPropertyChanged("CERT_ID_Relacionado")
 	        End Set
 	    End Property
 	    Private _CERT_ID_Relacionado As String
 	
-	    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
+	    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
 	    <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
 	    Public Property Fecha_Validez() As Global.System.Nullable(Of Date)
 	        Get
@@ -233,13 +233,13 @@ Partial Public Class certificados
 	            ' All dates on this entity are nullable and independent. Fecha_Validez,
 	            ' Fecha_Creacion and Fecha_Caducidad are not ordered against each other here.
 	            Me.ReportPropertyChanging("Fecha_Validez")
-	            Me._Fecha_Validez = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "Fecha_Validez")
+	            Me._Fecha_Validez = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "Fecha_Validez")
 	            Me.ReportPropertyChanged("Fecha_Validez")
 	        End Set
 	    End Property
 	    Private _Fecha_Validez As Global.System.Nullable(Of Date)
 	
-	    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
+	    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
 	    <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
 	    Public Property Fecha_Creacion() As Global.System.Nullable(Of Date)
 	        Get
@@ -247,13 +247,13 @@ Partial Public Class certificados
 	        End Get
 	        Set
 	            Me.ReportPropertyChanging("Fecha_Creacion")
-	            Me._Fecha_Creacion = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "Fecha_Creacion")
+	            Me._Fecha_Creacion = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "Fecha_Creacion")
 	            Me.ReportPropertyChanged("Fecha_Creacion")
 	        End Set
 	    End Property
 	    Private _Fecha_Creacion As Global.System.Nullable(Of Date)
 	
-	    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
+	    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
 	    <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
 	    Public Property Fecha_Caducidad() As Global.System.Nullable(Of Date)
 	        Get
@@ -261,7 +261,7 @@ Partial Public Class certificados
 	        End Get
 	        Set
 	            Me.ReportPropertyChanging("Fecha_Caducidad")
-	            Me._Fecha_Caducidad = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "Fecha_Caducidad")
+	            Me._Fecha_Caducidad = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "Fecha_Caducidad")
 	            Me.ReportPropertyChanged("Fecha_Caducidad")
 	        End Set
 	    End Property
@@ -272,7 +272,7 @@ Partial Public Class certificados
 	    ''' while Fecha_Peticion_Revocacion and Causa_Revocacion stay Nothing. Code reading them
 	    ''' must check each one.
 	    ''' </summary>
-	    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
+	    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
 	    <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
 	    Public Property Fecha_Peticion_Revocacion() As Global.System.Nullable(Of Date)
 	        Get
@@ -280,13 +280,13 @@ Partial Public Class certificados
 	        End Get
 	        Set
 	            Me.ReportPropertyChanging("Fecha_Peticion_Revocacion")
-	            Me._Fecha_Peticion_Revocacion = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "Fecha_Peticion_Revocacion")
+	            Me._Fecha_Peticion_Revocacion = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "Fecha_Peticion_Revocacion")
 	            Me.ReportPropertyChanged("Fecha_Peticion_Revocacion")
 	        End Set
 	    End Property
 	    Private _Fecha_Peticion_Revocacion As Global.System.Nullable(Of Date)
 	
-	    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
+	    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
 	    <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
 	    Public Property Fecha_Revocacion() As Global.System.Nullable(Of Date)
 	        Get
@@ -296,13 +296,13 @@ Partial Public Class certificados
 	            ' Nothing here stores NULL. Clearing the date is reported as a change like any
 	            ' other assignment.
 	            Me.ReportPropertyChanging("Fecha_Revocacion")
-	            Me._Fecha_Revocacion = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "Fecha_Revocacion")
+	            Me._Fecha_Revocacion = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "Fecha_Revocacion")
 	            Me.ReportPropertyChanged("Fecha_Revocacion")
 	        End Set
 	    End Property
 	    Private _Fecha_Revocacion As Global.System.Nullable(Of Date)
 	
-	    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
+	    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
 	    <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
 	    Public Property Causa_Revocacion() As String
 	        Get
@@ -310,13 +310,13 @@ Partial Public Class certificados
 	        End Get
 	        Set
 	            Me.ReportPropertyChanging("Causa_Revocacion")
-	            Me._Causa_Revocacion = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "Causa_Revocacion")
+	            Me._Causa_Revocacion = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "Causa_Revocacion")
 	            Me.ReportPropertyChanged("Causa_Revocacion")
 	        End Set
 	    End Property
 	    Private _Causa_Revocacion As String
 	
-	    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
+	    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
 	    <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
 	    Public Property Observaciones() As String
 	        Get
@@ -324,7 +324,7 @@ Partial Public Class certificados
 	        End Get
 	        Set
 	            Me.ReportPropertyChanging("Observaciones")
-	            Me._Observaciones = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "Observaciones")
+	            Me._Observaciones = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "Observaciones")
 	            Me.ReportPropertyChanged("Observaciones")
 	        End Set
 	    End Property
@@ -334,12 +334,12 @@ Partial Public Class certificados
 	    ''' This is the only binary property in these classes, and its getter differs from all the
 	    ''' others.
 	    ''' </summary>
-	    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
+	    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
 	    <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
 	    Public Property Contenedor_Claves() As Byte()
 	        Get
 	            ' Reads go through GetValidValue instead of returning the field directly.
-	            Return Global.System.Data.Objects.DataClasses.StructuralObject.GetValidValue(Me._Contenedor_Claves)
+	            Return Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.GetValidValue(Me._Contenedor_Claves)
 	        End Get
 	        Set
 	            ' Changes made to an array in place never reach this setter, so the tracker never
@@ -347,13 +347,13 @@ Partial Public Class certificados
 	            Me.ReportPropertyChanging("Contenedor_Claves")
 	            ' Nothing is allowed here because isNullable is true, so a certificate row can
 	            ' exist without this value.
-	            Me._Contenedor_Claves = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "Contenedor_Claves")
+	            Me._Contenedor_Claves = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "Contenedor_Claves")
 	            Me.ReportPropertyChanged("Contenedor_Claves")
 	        End Set
 	    End Property
 	    Private _Contenedor_Claves As Byte()
 	
-	    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
+	    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
 	    <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
 	    Public Property Fecha_Aviso_Caducidad() As Global.System.Nullable(Of Date)
 	        Get
@@ -363,7 +363,7 @@ Partial Public Class certificados
 	            ' This date is independent of Fecha_Caducidad. Nothing here derives one from the
 	            ' other.
 	            Me.ReportPropertyChanging("Fecha_Aviso_Caducidad")
-	            Me._Fecha_Aviso_Caducidad = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "Fecha_Aviso_Caducidad")
+	            Me._Fecha_Aviso_Caducidad = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "Fecha_Aviso_Caducidad")
 	            Me.ReportPropertyChanged("Fecha_Aviso_Caducidad")
 	        End Set
 	    End Property

@@ -3,10 +3,10 @@ Option Explicit On
 
 
 <Global.System.Serializable()>  _
-<Global.System.Data.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="servidorveModel", Name:="constantesc")>  _
+<Global.System.Data.Entity.Core.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="servidorveModel", Name:="constantesc")>  _
 <Global.System.Runtime.Serialization.DataContractAttribute(IsReference:=true)>  _
 Partial Public Class constantesc
-    Inherits Global.System.Data.Objects.DataClasses.EntityObject
+    Inherits Global.System.Data.Entity.Core.Objects.DataClasses.EntityObject
 	#Region "Factory Method"
 	
 	    '''<summary>
@@ -28,7 +28,7 @@ Partial Public Class constantesc
 	    ''' CGR, DES and TIP are nullable strings. Each setter reports every assignment and accepts
 	    ''' Nothing, with no other check.
 	    ''' </summary>
-	    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
+	    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
 	    <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
 	    Public Property CGR() As String
 	        Get
@@ -36,13 +36,13 @@ Partial Public Class constantesc
 	        End Get
 	        Set
 	            Me.ReportPropertyChanging("CGR")
-	            Me._CGR = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "CGR")
+	            Me._CGR = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "CGR")
 	            Me.ReportPropertyChanged("CGR")
 	        End Set
 	    End Property
 	    Private _CGR As String
 	
-	    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
+	    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
 	    <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
 	    Public Property DES() As String
 	        Get
@@ -50,13 +50,13 @@ Partial Public Class constantesc
 	        End Get
 	        Set
 	            Me.ReportPropertyChanging("DES")
-	            Me._DES = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "DES")
+	            Me._DES = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "DES")
 	            Me.ReportPropertyChanged("DES")
 	        End Set
 	    End Property
 	    Private _DES As String
 	
-	    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
+	    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
 	    <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
 	    Public Property TIP() As String
 	        Get
@@ -64,7 +64,7 @@ Partial Public Class constantesc
 	        End Get
 	        Set
 	            Me.ReportPropertyChanging("TIP")
-	            Me._TIP = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "TIP")
+	            Me._TIP = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "TIP")
 	            Me.ReportPropertyChanged("TIP")
 	        End Set
 	    End Property
@@ -74,7 +74,7 @@ Partial Public Class constantesc
 	    ''' This is the entity key. The setter skips unchanged values, so reassigning the same id on
 	    ''' a tracked row is allowed, while a different id is a key change.
 	    ''' </summary>
-	    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false)>  _
+	    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false)>  _
 	    <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
 	    Public Property id() As Integer
 	        Get
@@ -84,7 +84,7 @@ Partial Public Class constantesc
 	            ' A new instance holds 0, so setting id to 0 produces no change report.
 	            If (Me._id <> value) Then
 	                Me.ReportPropertyChanging("id")
-	                Me._id = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "id")
+	                Me._id = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "id")
 	                Me.ReportPropertyChanged("id")
 	            End If
 	        End Set

@@ -3,10 +3,10 @@ Option Explicit On
 
 
 <Global.System.Serializable()>  _
-<Global.System.Data.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="servidorveModel", Name:="constantesl")>  _
+<Global.System.Data.Entity.Core.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="servidorveModel", Name:="constantesl")>  _
 <Global.System.Runtime.Serialization.DataContractAttribute(IsReference:=true)>  _
 Partial Public Class constantesl
-    Inherits Global.System.Data.Objects.DataClasses.EntityObject
+    Inherits Global.System.Data.Entity.Core.Objects.DataClasses.EntityObject
 	#Region "Factory Method"
 	
 	    '''<summary>
@@ -27,7 +27,7 @@ Partial Public Class constantesl
 	    ''' NLI is the key here, as in certificados, but the two classes share no relationship in
 	    ''' this code.
 	    ''' </summary>
-	    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false)>  _
+	    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false)>  _
 	    <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
 	    Public Property NLI() As Integer
 	        Get
@@ -38,14 +38,14 @@ Partial Public Class constantesl
 	            ' key on an attached row.
 	            If (Me._NLI <> value) Then
 	                Me.ReportPropertyChanging("NLI")
-	                Me._NLI = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "NLI")
+	                Me._NLI = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "NLI")
 	                Me.ReportPropertyChanged("NLI")
 	            End If
 	        End Set
 	    End Property
 	    Private _NLI As Integer
 	
-	    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
+	    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
 	    <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
 	    Public Property COD() As String
 	        Get
@@ -55,13 +55,13 @@ Partial Public Class constantesl
 	            ' Like every string setter in these classes, this one passes true, so Nothing is
 	            ' accepted and saved as NULL.
 	            Me.ReportPropertyChanging("COD")
-	            Me._COD = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "COD")
+	            Me._COD = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "COD")
 	            Me.ReportPropertyChanged("COD")
 	        End Set
 	    End Property
 	    Private _COD As String
 	
-	    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
+	    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
 	    <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
 	    Public Property CGR() As String
 	        Get
@@ -69,13 +69,13 @@ Partial Public Class constantesl
 	        End Get
 	        Set
 	            Me.ReportPropertyChanging("CGR")
-	            Me._CGR = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "CGR")
+	            Me._CGR = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "CGR")
 	            Me.ReportPropertyChanged("CGR")
 	        End Set
 	    End Property
 	    Private _CGR As String
 	
-	    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
+	    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
 	    <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
 	    Public Property DES() As String
 	        Get
@@ -83,7 +83,7 @@ Partial Public Class constantesl
 	        End Get
 	        Set
 	            Me.ReportPropertyChanging("DES")
-	            Me._DES = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "DES")
+	            Me._DES = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "DES")
 	            Me.ReportPropertyChanged("DES")
 	        End Set
 	    End Property
@@ -93,7 +93,7 @@ Partial Public Class constantesl
 	    ''' VAA holds text, while VAN holds a number. The two are separate columns and nothing here
 	    ''' keeps them consistent.
 	    ''' </summary>
-	    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
+	    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
 	    <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
 	    Public Property VAA() As String
 	        Get
@@ -101,7 +101,7 @@ Partial Public Class constantesl
 	        End Get
 	        Set
 	            Me.ReportPropertyChanging("VAA")
-	            Me._VAA = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "VAA")
+	            Me._VAA = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "VAA")
 	            Me.ReportPropertyChanged("VAA")
 	        End Set
 	    End Property
@@ -111,7 +111,7 @@ Partial Public Class constantesl
 	    ''' VAN can be Nothing, which is distinct from 0.0. Callers must check HasValue rather than
 	    ''' treating a missing value as zero.
 	    ''' </summary>
-	    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
+	    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
 	    <Global.System.Runtime.Serialization.DataMemberAttribute()>  _
 	    Public Property VAN() As Global.System.Nullable(Of Double)
 	        Get
@@ -121,7 +121,7 @@ Partial Public Class constantesl
 	            Me.ReportPropertyChanging("VAN")
 	            ' No range check is applied. Any Double, including NaN or infinity, passes this
 	            ' setter.
-	            Me._VAN = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "VAN")
+	            Me._VAN = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "VAN")
 	            Me.ReportPropertyChanged("VAN")
 	        End Set
 	    End Property

@@ -3,10 +3,10 @@ Option Explicit On
 
 Imports System
 Imports System.Runtime.Serialization
-Imports System.Data.EntityClient
-Imports System.Data.Objects
-Imports System.Data.Objects.DataClasses
-Imports System.Data.Objects.ObjectQuery
+Imports System.Data.Entity.Core.EntityClient
+Imports System.Data.Entity.Core.Objects
+Imports System.Data.Entity.Core.Objects.DataClasses
+Imports System.Data.Entity.Core.Objects.ObjectQuery
 
 ''' <summary>
 ''' Entity class for the "documentosreservados_obsoleto" type of the "servidorveModel" conceptual
@@ -16,7 +16,7 @@ Imports System.Data.Objects.ObjectQuery
 ''' allows binary serialization.
 ''' </summary>
 <Serializable(),  _
- System.Data.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="servidorveModel", Name:="documentosreservados_obsoleto"),  _
+ System.Data.Entity.Core.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="servidorveModel", Name:="documentosreservados_obsoleto"),  _
  DataContract(IsReference:=true)>  _
 Public Class documentosreservados_obsoleto
     Inherits EntityObject

@@ -1,5 +1,5 @@
-Imports System.Data.EntityClient
-Imports System.Data.Objects.DataClasses
+Imports System.Data.Entity.Core.EntityClient
+Imports System.Data.Entity.Core.Objects.DataClasses
 Imports System.Runtime.Serialization
 Imports System.Xml.Serialization
 Imports System.ComponentModel

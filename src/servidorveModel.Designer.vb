@@ -2,15 +2,39 @@ Option Strict Off
 Option Explicit On
 
 Imports System
-Imports System.Data.Objects
-Imports System.Data.Objects.DataClasses
+Imports System.Data.Entity.Core.Objects
+Imports System.Data.Entity.Core.Objects.DataClasses
 Imports System.Linq
 Imports System.Runtime.Serialization
 Imports System.Xml.Serialization
 
 <Assembly: EdmSchemaAttribute()>
+<Assembly: EdmRelationshipAttribute("servidorveModel", "fichero_tipo", "enumeraciones", Global.System.Data.Entity.Core.Metadata.Edm.RelationshipMultiplicity.ZeroOrOne, GetType(enumeraciones), "ficheros", Global.System.Data.Entity.Core.Metadata.Edm.RelationshipMultiplicity.Many, GetType(ficheros), True)>
+<Assembly: EdmRelationshipAttribute("servidorveModel", "Facturas_Ficheros", "ficheros", Global.System.Data.Entity.Core.Metadata.Edm.RelationshipMultiplicity.One, GetType(ficheros), "facturas", Global.System.Data.Entity.Core.Metadata.Edm.RelationshipMultiplicity.Many, GetType(facturas), True)>
+<Assembly: EdmRelationshipAttribute("servidorveModel", "ficherosadjuntosemails_emails", "emails_obsoleto", Global.System.Data.Entity.Core.Metadata.Edm.RelationshipMultiplicity.ZeroOrOne, GetType(emails_obsoleto), "ficherosadjuntosemails_obsoleto", Global.System.Data.Entity.Core.Metadata.Edm.RelationshipMultiplicity.Many, GetType(ficherosadjuntosemails_obsoleto), True)>
 
 #Region "Contextos"
+
+''' <summary>
+''' Contexto del modelo servidorveModel: un ObjectSet por tabla.
+''' </summary>
+Public Class servidorveEntities
+    Inherits ObjectContext
+
+    Public Sub New(ByVal connectionString As String)
+        MyBase.New(connectionString, "servidorveEntities")
+    End Sub
+
+    Public ReadOnly Property constantesc() As ObjectSet(Of constantesc)
+        Get
+            If (_constantesc Is Nothing) Then
+                _constantesc = MyBase.CreateObjectSet(Of constantesc)("constantesc")
+            End If
+            Return _constantesc
+        End Get
+    End Property
+    Private _constantesc As ObjectSet(Of constantesc)
+End Class
 
 Public Class Utilidades
     Private Shared conexion As tsl5.Datos.BBDD
