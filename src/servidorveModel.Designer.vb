@@ -34,6 +34,286 @@ Public Class servidorveEntities
         End Get
     End Property
     Private _constantesc As ObjectSet(Of constantesc)
+
+    Public ReadOnly Property usuarios() As ObjectSet(Of usuarios)
+        Get
+            If (_usuarios Is Nothing) Then
+                _usuarios = MyBase.CreateObjectSet(Of usuarios)("usuarios")
+            End If
+            Return _usuarios
+        End Get
+    End Property
+    Private _usuarios As ObjectSet(Of usuarios)
+
+    Public ReadOnly Property grupos() As ObjectSet(Of grupos)
+        Get
+            If (_grupos Is Nothing) Then
+                _grupos = MyBase.CreateObjectSet(Of grupos)("grupos")
+            End If
+            Return _grupos
+        End Get
+    End Property
+    Private _grupos As ObjectSet(Of grupos)
+
+    Public ReadOnly Property excusu() As ObjectSet(Of excusu)
+        Get
+            If (_excusu Is Nothing) Then
+                _excusu = MyBase.CreateObjectSet(Of excusu)("excusu")
+            End If
+            Return _excusu
+        End Get
+    End Property
+    Private _excusu As ObjectSet(Of excusu)
+
+    Public ReadOnly Property excgru() As ObjectSet(Of excgru)
+        Get
+            If (_excgru Is Nothing) Then
+                _excgru = MyBase.CreateObjectSet(Of excgru)("excgru")
+            End If
+            Return _excgru
+        End Get
+    End Property
+    Private _excgru As ObjectSet(Of excgru)
+
+    Public ReadOnly Property constantesl() As ObjectSet(Of constantesl)
+        Get
+            If (_constantesl Is Nothing) Then
+                _constantesl = MyBase.CreateObjectSet(Of constantesl)("constantesl")
+            End If
+            Return _constantesl
+        End Get
+    End Property
+    Private _constantesl As ObjectSet(Of constantesl)
+
+    Public ReadOnly Property entidades() As ObjectSet(Of entidades)
+        Get
+            If (_entidades Is Nothing) Then
+                _entidades = MyBase.CreateObjectSet(Of entidades)("entidades")
+            End If
+            Return _entidades
+        End Get
+    End Property
+    Private _entidades As ObjectSet(Of entidades)
+
+    Public ReadOnly Property certificados() As ObjectSet(Of certificados)
+        Get
+            If (_certificados Is Nothing) Then
+                _certificados = MyBase.CreateObjectSet(Of certificados)("certificados")
+            End If
+            Return _certificados
+        End Get
+    End Property
+    Private _certificados As ObjectSet(Of certificados)
+
+    Public ReadOnly Property certificaciones() As ObjectSet(Of certificaciones)
+        Get
+            If (_certificaciones Is Nothing) Then
+                _certificaciones = MyBase.CreateObjectSet(Of certificaciones)("certificaciones")
+            End If
+            Return _certificaciones
+        End Get
+    End Property
+    Private _certificaciones As ObjectSet(Of certificaciones)
+
+    Public ReadOnly Property revocaciones() As ObjectSet(Of revocaciones)
+        Get
+            If (_revocaciones Is Nothing) Then
+                _revocaciones = MyBase.CreateObjectSet(Of revocaciones)("revocaciones")
+            End If
+            Return _revocaciones
+        End Get
+    End Property
+    Private _revocaciones As ObjectSet(Of revocaciones)
+
+    Public ReadOnly Property crl() As ObjectSet(Of crl)
+        Get
+            If (_crl Is Nothing) Then
+                _crl = MyBase.CreateObjectSet(Of crl)("crl")
+            End If
+            Return _crl
+        End Get
+    End Property
+    Private _crl As ObjectSet(Of crl)
+
+    Public ReadOnly Property historicoencadenamiento() As ObjectSet(Of historicoencadenamiento)
+        Get
+            If (_historicoencadenamiento Is Nothing) Then
+                _historicoencadenamiento = MyBase.CreateObjectSet(Of historicoencadenamiento)("historicoencadenamiento")
+            End If
+            Return _historicoencadenamiento
+        End Get
+    End Property
+    Private _historicoencadenamiento As ObjectSet(Of historicoencadenamiento)
+
+    Public ReadOnly Property enumeraciones() As ObjectSet(Of enumeraciones)
+        Get
+            If (_enumeraciones Is Nothing) Then
+                _enumeraciones = MyBase.CreateObjectSet(Of enumeraciones)("enumeraciones")
+            End If
+            Return _enumeraciones
+        End Get
+    End Property
+    Private _enumeraciones As ObjectSet(Of enumeraciones)
+
+    Public ReadOnly Property ficheros() As ObjectSet(Of ficheros)
+        Get
+            If (_ficheros Is Nothing) Then
+                _ficheros = MyBase.CreateObjectSet(Of ficheros)("ficheros")
+            End If
+            Return _ficheros
+        End Get
+    End Property
+    Private _ficheros As ObjectSet(Of ficheros)
+
+    Public ReadOnly Property facturas() As ObjectSet(Of facturas)
+        Get
+            If (_facturas Is Nothing) Then
+                _facturas = MyBase.CreateObjectSet(Of facturas)("facturas")
+            End If
+            Return _facturas
+        End Get
+    End Property
+    Private _facturas As ObjectSet(Of facturas)
+
+    Public ReadOnly Property documentacionadjunta() As ObjectSet(Of documentacionadjunta)
+        Get
+            If (_documentacionadjunta Is Nothing) Then
+                _documentacionadjunta = MyBase.CreateObjectSet(Of documentacionadjunta)("documentacionadjunta")
+            End If
+            Return _documentacionadjunta
+        End Get
+    End Property
+    Private _documentacionadjunta As ObjectSet(Of documentacionadjunta)
+
+    Public ReadOnly Property ficherosfirmadoscoas() As ObjectSet(Of ficherosfirmadoscoas)
+        Get
+            If (_ficherosfirmadoscoas Is Nothing) Then
+                _ficherosfirmadoscoas = MyBase.CreateObjectSet(Of ficherosfirmadoscoas)("ficherosfirmadoscoas")
+            End If
+            Return _ficherosfirmadoscoas
+        End Get
+    End Property
+    Private _ficherosfirmadoscoas As ObjectSet(Of ficherosfirmadoscoas)
+
+    Public ReadOnly Property emails_obsoleto() As ObjectSet(Of emails_obsoleto)
+        Get
+            If (_emails_obsoleto Is Nothing) Then
+                _emails_obsoleto = MyBase.CreateObjectSet(Of emails_obsoleto)("emails_obsoleto")
+            End If
+            Return _emails_obsoleto
+        End Get
+    End Property
+    Private _emails_obsoleto As ObjectSet(Of emails_obsoleto)
+
+    Public ReadOnly Property ficherosadjuntosemails_obsoleto() As ObjectSet(Of ficherosadjuntosemails_obsoleto)
+        Get
+            If (_ficherosadjuntosemails_obsoleto Is Nothing) Then
+                _ficherosadjuntosemails_obsoleto = MyBase.CreateObjectSet(Of ficherosadjuntosemails_obsoleto)("ficherosadjuntosemails_obsoleto")
+            End If
+            Return _ficherosadjuntosemails_obsoleto
+        End Get
+    End Property
+    Private _ficherosadjuntosemails_obsoleto As ObjectSet(Of ficherosadjuntosemails_obsoleto)
+
+    Public ReadOnly Property cambioestados_obsoleto() As ObjectSet(Of cambioestados_obsoleto)
+        Get
+            If (_cambioestados_obsoleto Is Nothing) Then
+                _cambioestados_obsoleto = MyBase.CreateObjectSet(Of cambioestados_obsoleto)("cambioestados_obsoleto")
+            End If
+            Return _cambioestados_obsoleto
+        End Get
+    End Property
+    Private _cambioestados_obsoleto As ObjectSet(Of cambioestados_obsoleto)
+
+    Public ReadOnly Property documentosaimprimir_obsoleto() As ObjectSet(Of documentosaimprimir_obsoleto)
+        Get
+            If (_documentosaimprimir_obsoleto Is Nothing) Then
+                _documentosaimprimir_obsoleto = MyBase.CreateObjectSet(Of documentosaimprimir_obsoleto)("documentosaimprimir_obsoleto")
+            End If
+            Return _documentosaimprimir_obsoleto
+        End Get
+    End Property
+    Private _documentosaimprimir_obsoleto As ObjectSet(Of documentosaimprimir_obsoleto)
+
+    Public ReadOnly Property documentosreservados_obsoleto() As ObjectSet(Of documentosreservados_obsoleto)
+        Get
+            If (_documentosreservados_obsoleto Is Nothing) Then
+                _documentosreservados_obsoleto = MyBase.CreateObjectSet(Of documentosreservados_obsoleto)("documentosreservados_obsoleto")
+            End If
+            Return _documentosreservados_obsoleto
+        End Get
+    End Property
+    Private _documentosreservados_obsoleto As ObjectSet(Of documentosreservados_obsoleto)
+
+    Public ReadOnly Property entidadesreconocidas_obsoleto() As ObjectSet(Of entidadesreconocidas_obsoleto)
+        Get
+            If (_entidadesreconocidas_obsoleto Is Nothing) Then
+                _entidadesreconocidas_obsoleto = MyBase.CreateObjectSet(Of entidadesreconocidas_obsoleto)("entidadesreconocidas_obsoleto")
+            End If
+            Return _entidadesreconocidas_obsoleto
+        End Get
+    End Property
+    Private _entidadesreconocidas_obsoleto As ObjectSet(Of entidadesreconocidas_obsoleto)
+
+    Public ReadOnly Property ficherosautorizados_obsoleto() As ObjectSet(Of ficherosautorizados_obsoleto)
+        Get
+            If (_ficherosautorizados_obsoleto Is Nothing) Then
+                _ficherosautorizados_obsoleto = MyBase.CreateObjectSet(Of ficherosautorizados_obsoleto)("ficherosautorizados_obsoleto")
+            End If
+            Return _ficherosautorizados_obsoleto
+        End Get
+    End Property
+    Private _ficherosautorizados_obsoleto As ObjectSet(Of ficherosautorizados_obsoleto)
+
+    Public ReadOnly Property firmantesficherosrecibidos_obsoleto() As ObjectSet(Of firmantesficherosrecibidos_obsoleto)
+        Get
+            If (_firmantesficherosrecibidos_obsoleto Is Nothing) Then
+                _firmantesficherosrecibidos_obsoleto = MyBase.CreateObjectSet(Of firmantesficherosrecibidos_obsoleto)("firmantesficherosrecibidos_obsoleto")
+            End If
+            Return _firmantesficherosrecibidos_obsoleto
+        End Get
+    End Property
+    Private _firmantesficherosrecibidos_obsoleto As ObjectSet(Of firmantesficherosrecibidos_obsoleto)
+
+    Public ReadOnly Property instalaciones_obsoleto() As ObjectSet(Of instalaciones_obsoleto)
+        Get
+            If (_instalaciones_obsoleto Is Nothing) Then
+                _instalaciones_obsoleto = MyBase.CreateObjectSet(Of instalaciones_obsoleto)("instalaciones_obsoleto")
+            End If
+            Return _instalaciones_obsoleto
+        End Get
+    End Property
+    Private _instalaciones_obsoleto As ObjectSet(Of instalaciones_obsoleto)
+
+    Public ReadOnly Property organismosasociados_obsoleto() As ObjectSet(Of organismosasociados_obsoleto)
+        Get
+            If (_organismosasociados_obsoleto Is Nothing) Then
+                _organismosasociados_obsoleto = MyBase.CreateObjectSet(Of organismosasociados_obsoleto)("organismosasociados_obsoleto")
+            End If
+            Return _organismosasociados_obsoleto
+        End Get
+    End Property
+    Private _organismosasociados_obsoleto As ObjectSet(Of organismosasociados_obsoleto)
+
+    Public ReadOnly Property sucesos_obsoleto() As ObjectSet(Of sucesos_obsoleto)
+        Get
+            If (_sucesos_obsoleto Is Nothing) Then
+                _sucesos_obsoleto = MyBase.CreateObjectSet(Of sucesos_obsoleto)("sucesos_obsoleto")
+            End If
+            Return _sucesos_obsoleto
+        End Get
+    End Property
+    Private _sucesos_obsoleto As ObjectSet(Of sucesos_obsoleto)
+
+    Public ReadOnly Property trabajosreservados_obsoleto() As ObjectSet(Of trabajosreservados_obsoleto)
+        Get
+            If (_trabajosreservados_obsoleto Is Nothing) Then
+                _trabajosreservados_obsoleto = MyBase.CreateObjectSet(Of trabajosreservados_obsoleto)("trabajosreservados_obsoleto")
+            End If
+            Return _trabajosreservados_obsoleto
+        End Get
+    End Property
+    Private _trabajosreservados_obsoleto As ObjectSet(Of trabajosreservados_obsoleto)
 End Class
 
 Public Class Utilidades
