@@ -70,20 +70,20 @@ Public Class ObsoletasTests
             Dim reservado As documentosreservados_obsoleto = db.documentosreservados_obsoleto.Single(Function(x) x.NLI = 623)
             Assert.Equal({False, True}, {reservado.UltimoEnvioComunicadoAHP, reservado.VisadoUrgente})
             Assert.Equal(12.5, reservado.Pago_Anticipado_1.Value)
-            Assert.True(db.firmantesficherosrecibidos_obsoleto.Single(Function(x) x.NLI = 626).Ha_Firmado)
-            Assert.True(db.instalaciones_obsoleto.Single(Function(x) x.Numero_Instalacion = "I-PRUEBA").Activada)
-            Assert.Equal("Organismo", db.organismosasociados_obsoleto.Single(Function(x) x.id = 628).Nombre)
-            Assert.Equal("Mensaje de prueba", db.sucesos_obsoleto.Single(Function(x) x.NLI = 629).Mensaje)
-            Assert.Equal(7, db.trabajosreservados_obsoleto.Single(Function(x) x.NLI = 630).Trabajo)
-            Dim filas As New List(Of Object) From {cambio, reservado,
+            Dim firmante As firmantesficherosrecibidos_obsoleto = db.firmantesficherosrecibidos_obsoleto.Single(Function(x) x.NLI = 626)
+            Assert.True(firmante.Ha_Firmado)
+            Dim instalacion As instalaciones_obsoleto = db.instalaciones_obsoleto.Single(Function(x) x.Numero_Instalacion = "I-PRUEBA")
+            Assert.True(instalacion.Activada)
+            Dim organismo As organismosasociados_obsoleto = db.organismosasociados_obsoleto.Single(Function(x) x.id = 628)
+            Assert.Equal("Organismo", organismo.Nombre)
+            Dim suceso As sucesos_obsoleto = db.sucesos_obsoleto.Single(Function(x) x.NLI = 629)
+            Assert.Equal("Mensaje de prueba", suceso.Mensaje)
+            Dim trabajo As trabajosreservados_obsoleto = db.trabajosreservados_obsoleto.Single(Function(x) x.NLI = 630)
+            Assert.Equal(7, trabajo.Trabajo)
+            Dim filas As New List(Of Object) From {cambio, reservado, firmante, instalacion, organismo, suceso, trabajo,
                 db.documentosaimprimir_obsoleto.Single(Function(x) x.iddocumento = 622),
                 db.entidadesreconocidas_obsoleto.Single(Function(x) x.CIF = "B-PRUEBA"),
-                db.ficherosautorizados_obsoleto.Single(Function(x) x.id = 625),
-                db.firmantesficherosrecibidos_obsoleto.Single(Function(x) x.NLI = 626),
-                db.instalaciones_obsoleto.Single(Function(x) x.Numero_Instalacion = "I-PRUEBA"),
-                db.organismosasociados_obsoleto.Single(Function(x) x.id = 628),
-                db.sucesos_obsoleto.Single(Function(x) x.NLI = 629),
-                db.trabajosreservados_obsoleto.Single(Function(x) x.NLI = 630)}
+                db.ficherosautorizados_obsoleto.Single(Function(x) x.id = 625)}
             filas.ForEach(Sub(f) db.DeleteObject(f))
             db.SaveChanges()
         End Using
