@@ -340,11 +340,13 @@ Public Class Utilidades
         Try
             Timer.Start()
             While True
+                Dim db As servidorveEntities = Nothing
                 Try
-                    Dim db As servidorveEntities = New servidorveEntities(tsl5.bbdd.ObtieneEntityConnectionStringMysql(Servidor, Database, Puerto, Usuario, Passwordenc, "servidor", False, False))
+                    db = New servidorveEntities(tsl5.bbdd.ObtieneEntityConnectionStringMysql(Servidor, Database, Puerto, Usuario, Passwordenc, "servidor", False, False))
                     Dim cuantos As Integer = db.constantesc.Count
                     Return db
                 Catch ex As Exception
+                    If (db IsNot Nothing) Then db.Dispose()
                     If (Timer.ElapsedMilliseconds > MiliSegundosReintentos) Then
                         Throw New Exception("Error conectando a " + Servidor + " puerto " + Puerto.ToString + " usuario " + Usuario + " " + ex.Message, ex)
                     End If
