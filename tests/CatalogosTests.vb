@@ -1,6 +1,6 @@
 Imports Xunit
 
-' Trabajo 3: constantes y catálogos.
+' Constantes y catálogos.
 Public Class CatalogosTests
 
     <Fact>

@@ -1,6 +1,6 @@
 Imports Xunit
 
-' Trabajo 4: certificados, certificaciones, revocaciones, crl e histórico de encadenamiento.
+' Certificados, certificaciones, revocaciones, crl e histórico de encadenamiento.
 Public Class CertificadosTests
 
     Private ReadOnly claves As Byte() = {0, 1, 2, 127, 128, 255}

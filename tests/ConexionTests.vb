@@ -1,6 +1,6 @@
 Imports Xunit
 
-' Trabajo 1: abrir la base de datos del servidor.
+' Abrir la base de datos del servidor.
 Public Class ConexionTests
 
     <Fact>

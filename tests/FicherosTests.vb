@@ -1,6 +1,6 @@
 Imports Xunit
 
-' Trabajo 5: ficheros con su tipo y sus facturas, documentación adjunta y ficheros firmados.
+' Ficheros con su tipo y sus facturas, documentación adjunta y ficheros firmados.
 Public Class FicherosTests
 
     Private ReadOnly contenido As Byte() = {37, 80, 68, 70, 0, 255}

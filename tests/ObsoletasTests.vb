@@ -1,6 +1,6 @@
 Imports Xunit
 
-' Trabajo 6: las tablas obsoletas siguen legibles y escribibles.
+' Las tablas obsoletas siguen legibles y escribibles.
 Public Class ObsoletasTests
 
     <Fact>

@@ -1,6 +1,6 @@
 Imports Xunit
 
-' Trabajo 2: usuarios, grupos y sus excepciones de permisos.
+' Usuarios, grupos y sus excepciones de permisos.
 Public Class UsuariosTests
 
     <Fact>
