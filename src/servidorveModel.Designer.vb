@@ -328,8 +328,7 @@ Public Class Utilidades
             conexion = bd
         End If
         Try
-            Dim con As servidorveEntities = Conectar(conexion.Servidor, conexion.DataBase, conexion.Puerto, conexion.Usuario, conexion.Password)
-            Return con
+            Return Conectar(conexion.Servidor, conexion.DataBase, conexion.Puerto, conexion.Usuario, conexion.Password)
         Catch ex As Exception
             Throw New Exception(ex.Message, ex)
         End Try
