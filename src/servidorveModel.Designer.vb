@@ -391,7 +391,6 @@ End Class
 
 #Region "Entidades"
 
-#Region "Entidades Traducidas"
 #Region "Entidad Maestra organismosasociados_obsoleto "
 
 <EdmEntityTypeAttribute(NamespaceName:="servidorveModel", Name:="organismosasociados_obsoleto"), Serializable(), DataContractAttribute(IsReference:=True)>
@@ -855,6 +854,5 @@ Public Class usuarios
 
 End Class
 
-#End Region
 #End Region
 #End Region
